@@ -1,15 +1,15 @@
 Public Class settings
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        AppSettings.AutoCopy = autocopy.Checked
-        AppSettings.SavePrompt = saveprompt.Checked
-        AppSettings.TopMost = showtopmost.Checked
-        AppSettings.CanvasColor = canvasbg.BackColor
+        My.Settings.AutoCopy = autocopy.Checked
+        My.Settings.SavePrompt = saveprompt.Checked
+        My.Settings.TopMost = showtopmost.Checked
+        My.Settings.CanvasColor = canvasbg.BackColor
         ' Transparent overrides the colour picked in imgbg, which is then not saved.
         If imgtrans.Checked = True Then
-            AppSettings.ImageColor = Color.Transparent
+            My.Settings.ImageColor = Color.Transparent
         Else
-            AppSettings.ImageColor = imgbg.BackColor
+            My.Settings.ImageColor = imgbg.BackColor
         End If
         DialogResult = System.Windows.Forms.DialogResult.OK
         Close()
@@ -25,17 +25,17 @@ Public Class settings
     End Sub
 
     Private Sub settings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        autocopy.Checked = AppSettings.AutoCopy
-        saveprompt.Checked = AppSettings.SavePrompt
-        showtopmost.Checked = AppSettings.TopMost
-        canvasbg.BackColor = AppSettings.CanvasColor
+        autocopy.Checked = My.Settings.AutoCopy
+        saveprompt.Checked = My.Settings.SavePrompt
+        showtopmost.Checked = My.Settings.TopMost
+        canvasbg.BackColor = My.Settings.CanvasColor
         ' Color equality also compares the name, so this matches only the named Transparent that
         ' OK stores, not any other zero-alpha colour.
-        If AppSettings.ImageColor = Color.Transparent Then
+        If My.Settings.ImageColor = Color.Transparent Then
             ' This raises CheckedChanged, which disables imgbg; imgbg keeps its designer colour.
             imgtrans.Checked = True
         Else
-            imgbg.BackColor = AppSettings.ImageColor
+            imgbg.BackColor = My.Settings.ImageColor
         End If
     End Sub
 End Class
