@@ -150,7 +150,6 @@ Partial Class settings
         Me.imgbg.BackColor = System.Drawing.Color.White
         Me.imgbg.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.imgbg.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.imgbg.Enabled = False
         Me.imgbg.Location = New System.Drawing.Point(164, 39)
         Me.imgbg.Name = "imgbg"
         Me.imgbg.Size = New System.Drawing.Size(18, 12)

@@ -25,6 +25,15 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub OpeningWithAStoredImageColourLeavesItsBoxEnabled()
+        Using dialog = OpenOptions(False, True, Color.White, Color.Olive)
+            Assert.False(dialog.imgtrans.Checked)
+            Assert.True(dialog.imgbg.Enabled)
+            Assert.Equal(Color.Olive, dialog.imgbg.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OKStoresEveryOption()
         Using dialog = OpenOptions(True, False, Color.White, Color.Olive)
             dialog.autocopy.Checked = False
