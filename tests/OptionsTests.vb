@@ -37,7 +37,7 @@ Public Class OptionsTests
     Public Sub OKStoresEveryOption()
         Using dialog = OpenOptions(True, False, Color.White, Color.Olive)
             dialog.autocopy.Checked = False
-            dialog.saveprompt.Checked = False
+            dialog.saveprompt.Checked = True
             dialog.showtopmost.Checked = True
             dialog.canvasbg.BackColor = Color.Navy
             dialog.imgbg.BackColor = Color.Maroon
@@ -45,7 +45,7 @@ Public Class OptionsTests
             Assert.Equal(DialogResult.OK, dialog.DialogResult)
         End Using
         Assert.False(Stored.AutoCopy)
-        Assert.False(Stored.SavePrompt)
+        Assert.True(Stored.SavePrompt)
         Assert.True(Stored.TopMost)
         Assert.Equal(Color.Navy, Stored.CanvasColor)
         Assert.Equal(Color.Maroon, Stored.ImageColor)
